@@ -28,8 +28,6 @@ Public Class Form1
             p = staff(j) ' Write the text to the stream.
             sw.Write(p.firstName1)
             sw.Write(",")
-            sw.Write(p.lastName2)
-            sw.Write(",")
             sw.Write(p.firstName2)
             sw.Write(",")
             sw.Write(p.lastName)
@@ -38,7 +36,11 @@ Public Class Form1
             sw.Write(",")
             sw.Write(p.cJob)
             sw.Write(",")
-            sw.WriteLine(p.photo)
+            sw.Write(p.photo)
+            sw.Write(",")
+            sw.Write(p.firstName1)
+            sw.Write(",")
+            sw.WriteLine(p.lastName2)
         Next
         sw.Close()
     End Sub
