@@ -62,15 +62,15 @@ Public Class Form1
             ' A line with fewer fields leaves the later members at their defaults, Nothing or
             ' zero, because of the Count checks below.
             Dim result() As String : result = Split(sr.ReadLine, ",")
-            Dim p As Employee
+            Dim p As New Employee
             p.firstName1 = result(0)
             If result.Count > 1 Then
                 p.firstName2 = result(1)
             End If
             If result.Count > 2 Then
                 p.lastName = result(2) '1 for each type of information
+                Me.ComboBox1.Items.Add(p.lastName) 'add lastnames to combo box so they can be searched
             End If
-            Me.ComboBox1.Items.Add(p.lastName) 'add lastnames to combo box so they can be searched
             If result.Count > 3 Then
                 ' Text that is not a number makes this conversion throw.
                 p.netWorth = result(3)
