@@ -52,10 +52,12 @@ Public Class Form1
         ALNText.Clear()
         JobText.Clear()
         PictureBox1.Image = Nothing 'also clears picturebox
+        PictureBox1.ImageLocation = Nothing 'and the path that update stores as the photo
     End Sub
 
     Sub Read()
         Dim sr As StreamReader
+        If Not File.Exists("Data.txt") Then Exit Sub 'first run, no records yet
         ' Open the file and the stream for input.
         sr = File.OpenText("Data.txt")
         While sr.Peek <> -1
@@ -157,7 +159,12 @@ Public Class Form1
         p.firstName1 = AFNText.Text
         p.firstName2 = CFNText.Text
         p.lastName = CLNText.Text
-        p.netWorth = NWText.Text
+        If IsNumeric(NWText.Text) Then
+            p.netWorth = NWText.Text
+        ElseIf NWText.Text <> "" Then 'an empty box stores 0
+            MessageBox.Show("Actor Net Worth must be a number.")
+            Exit Sub
+        End If
         p.photo = PictureBox1.ImageLocation
         p.lastName2 = ALNText.Text
         p.cJob = JobText.Text
@@ -182,6 +189,10 @@ Public Class Form1
             staff(i) = staff(i + 1) 'that entry is replaced by the one after it, moving all other entries down
         Next
         count = count - 1
+        If current > count - 1 And count > 0 Then
+            current = count - 1 'the last entry was deleted, so the one before it is shown
+        End If
+        Clear()
         Show(staff(current))
         ' Save writes only the first count entries, so the slot dropped off the end is not
         ' written.
@@ -192,10 +203,11 @@ Public Class Form1
         For i As Integer = 0 To count - 1 'looks for a match for what has been selected
             ' Same rule as the search button: a pattern match that ignores case, where the last
             ' match wins.
-            If staff(i).lastName.ToUpper Like ComboBox1.Text.ToUpper Then
+            If UCase(staff(i).lastName) Like ComboBox1.Text.ToUpper Then
                 current = i
             End If
         Next
+        Clear()
         Show(staff(current))
     End Sub
 
@@ -204,10 +216,11 @@ Public Class Form1
             ' Like does pattern matching, so * ? # and [ ] in the search box act as wildcards.
             ' Upper-casing both sides makes "SM*" match "Smith". The loop does not stop at a
             ' match, so the last match wins. With no match, the current record is shown again.
-            If staff(f).lastName.ToUpper Like SearchBox.Text.ToUpper Then 'allows for wildcard matching to the search box information
+            If UCase(staff(f).lastName) Like SearchBox.Text.ToUpper Then 'allows for wildcard matching to the search box information
                 current = f
             End If
         Next
+        Clear()
         Show(staff(current))
     End Sub
 End Class

@@ -48,6 +48,8 @@ Public Class Form1Tests
         Dim f = Start(Records)
         Assert.Equal(Alice, Shown(f))
         Assert.Equal({"Stone", "Harlow", "Quill"}, f.ComboBox1.Items.Cast(Of String)())
+        File.Delete(Path.Combine(folder, "Data.txt"))
+        Assert.Equal(",,,0,,", Shown(Start(Records)))
     End Sub
 
     <Fact>
@@ -82,6 +84,10 @@ Public Class Form1Tests
         f.SearchBox.Text = "Smith"
         f.SearchButton.PerformClick()
         Assert.Equal(Ben, Shown(f))
+        f.NewButton.PerformClick()
+        f.SearchBox.Text = "quill"
+        f.SearchButton.PerformClick()
+        Assert.Equal(Clara, Shown(f))
     End Sub
 
     <Fact>
@@ -89,6 +95,9 @@ Public Class Form1Tests
         Dim f = Start(Records)
         f.ComboBox1.SelectedItem = "Quill"
         Assert.Equal(Clara, Shown(f))
+        f.NewButton.PerformClick()
+        f.ComboBox1.SelectedItem = "Stone"
+        Assert.Equal(Alice, Shown(f))
     End Sub
 
     <Fact>
@@ -103,6 +112,9 @@ Public Class Form1Tests
         Assert.Equal(New Size(4, 6), f.PictureBox1.Image.Size)
         f.UpdateButton.PerformClick()
         Assert.Equal("Alice,Vera,Stone,1500000,Detective," & photo & ",Alice,Moreno", Saved()(0))
+        f.NextButton.PerformClick()
+        f.UpdateButton.PerformClick()
+        Assert.Equal("Ben,Jack,Harlow,820000,Pilot,,Ben,Okafor", Saved()(1))
     End Sub
 
     <Fact>
@@ -116,6 +128,9 @@ Public Class Form1Tests
         f.NextButton.PerformClick()
         Assert.Equal("Ben,Jack,Harlow,999,Chef,Okafor", Shown(f))
         Assert.Equal("Ben,Jack,Harlow,999,Chef,,Ben,Okafor", Saved()(1))
+        f.NWText.Text = ""
+        f.UpdateButton.PerformClick()
+        Assert.Equal("Ben,Jack,Harlow,0,Chef,,Ben,Okafor", Saved()(1))
     End Sub
 
     <Fact>
@@ -146,6 +161,9 @@ Public Class Form1Tests
         f.PrevButton.PerformClick()
         Assert.Equal(Ben, Shown(f))
         Assert.Equal({"Ben,Jack,Harlow,820000,Pilot,,Ben,Okafor", "Clara,Nina,Quill,2300000,Engineer,,Clara,Lindqvist"}, Saved())
+        f.LastButton.PerformClick()
+        f.DeleteButton.PerformClick()
+        Assert.Equal(Ben, Shown(f))
     End Sub
 
     <Fact>
