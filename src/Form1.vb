@@ -2,10 +2,10 @@ Imports System.IO
 
 Public Class Form1
     Structure Employee
-        Dim firstName1 As String
-        Dim firstName2 As String
-        Dim lastName As String
-        Dim lastName2 As String
+        Dim actorFirstName As String
+        Dim characterFirstName As String
+        Dim characterLastName As String
+        Dim actorLastName As String
         Dim netWorth As Double
         Dim cJob As String
         Dim photo As String
@@ -26,11 +26,11 @@ Public Class Form1
         For j As Integer = 0 To (count - 1)
             Dim p As Employee
             p = staff(j) ' Write the text to the stream.
-            sw.Write(p.firstName1)
+            sw.Write(p.actorFirstName)
             sw.Write(",")
-            sw.Write(p.firstName2)
+            sw.Write(p.characterFirstName)
             sw.Write(",")
-            sw.Write(p.lastName)
+            sw.Write(p.characterLastName)
             sw.Write(",")
             sw.Write(p.netWorth)
             sw.Write(",")
@@ -38,9 +38,9 @@ Public Class Form1
             sw.Write(",")
             sw.Write(p.photo)
             sw.Write(",")
-            sw.Write(p.firstName1)
+            sw.Write(p.actorFirstName)
             sw.Write(",")
-            sw.WriteLine(p.lastName2)
+            sw.WriteLine(p.actorLastName)
         Next
         sw.Close()
     End Sub
@@ -65,13 +65,13 @@ Public Class Form1
             ' zero, because of the Count checks below.
             Dim result() As String : result = Split(sr.ReadLine, ",")
             Dim p As New Employee
-            p.firstName1 = result(0)
+            p.actorFirstName = result(0)
             If result.Count > 1 Then
-                p.firstName2 = result(1)
+                p.characterFirstName = result(1)
             End If
             If result.Count > 2 Then
-                p.lastName = result(2) '1 for each type of information
-                Me.ComboBox1.Items.Add(p.lastName) 'add lastnames to combo box so they can be searched
+                p.characterLastName = result(2) '1 for each type of information
+                Me.ComboBox1.Items.Add(p.characterLastName) 'add lastnames to combo box so they can be searched
             End If
             If result.Count > 3 Then
                 ' Text that is not a number makes this conversion throw.
@@ -84,10 +84,10 @@ Public Class Form1
                 p.photo = result(5)
             End If
             If result.Count > 6 Then
-                p.firstName1 = result(6)
+                p.actorFirstName = result(6)
             End If
             If result.Count > 7 Then
-                p.lastName2 = result(7)
+                p.actorLastName = result(7)
             End If
             ' The array has 101 slots, indexes 0 to 100, so the file may hold at most 101 lines.
             staff(count) = p
@@ -97,11 +97,11 @@ Public Class Form1
     End Sub
 
     Sub Show(ByVal e As Employee)
-        AFNText.Text = e.firstName1 'Like this there a variable is set to the textbox based off the passed parameter
-        CFNText.Text = e.firstName2
-        CLNText.Text = e.lastName
+        AFNText.Text = e.actorFirstName 'Like this there a variable is set to the textbox based off the passed parameter
+        CFNText.Text = e.characterFirstName
+        CLNText.Text = e.characterLastName
         NWText.Text = e.netWorth
-        ALNText.Text = e.lastName2
+        ALNText.Text = e.actorLastName
         JobText.Text = e.cJob
         ' A missing photo file leaves the picture box as it was, which is why the navigation
         ' handlers call Clear before Show.
@@ -156,9 +156,9 @@ Public Class Form1
 
     Private Sub UpdateButton_Click(sender As Object, e As EventArgs) Handles UpdateButton.Click
         Dim p As Employee
-        p.firstName1 = AFNText.Text
-        p.firstName2 = CFNText.Text
-        p.lastName = CLNText.Text
+        p.actorFirstName = AFNText.Text
+        p.characterFirstName = CFNText.Text
+        p.characterLastName = CLNText.Text
         If IsNumeric(NWText.Text) Then
             p.netWorth = NWText.Text
         ElseIf NWText.Text <> "" Then 'an empty box stores 0
@@ -166,7 +166,7 @@ Public Class Form1
             Exit Sub
         End If
         p.photo = PictureBox1.ImageLocation
-        p.lastName2 = ALNText.Text
+        p.actorLastName = ALNText.Text
         p.cJob = JobText.Text
         staff(current) = p ' the staff array is modified to reflect changes made in the form to allow for information modification
         Save()
@@ -203,7 +203,7 @@ Public Class Form1
         For i As Integer = 0 To count - 1 'looks for a match for what has been selected
             ' Same rule as the search button: a pattern match that ignores case, where the last
             ' match wins.
-            If UCase(staff(i).lastName) Like ComboBox1.Text.ToUpper Then
+            If UCase(staff(i).characterLastName) Like ComboBox1.Text.ToUpper Then
                 current = i
             End If
         Next
@@ -216,7 +216,7 @@ Public Class Form1
             ' Like does pattern matching, so * ? # and [ ] in the search box act as wildcards.
             ' Upper-casing both sides makes "SM*" match "Smith". The loop does not stop at a
             ' match, so the last match wins. With no match, the current record is shown again.
-            If UCase(staff(f).lastName) Like SearchBox.Text.ToUpper Then 'allows for wildcard matching to the search box information
+            If UCase(staff(f).characterLastName) Like SearchBox.Text.ToUpper Then 'allows for wildcard matching to the search box information
                 current = f
             End If
         Next
