@@ -63,7 +63,7 @@ Public Class Form1
         While sr.Peek <> -1
             ' A line with fewer fields leaves the later members at their defaults, Nothing or
             ' zero, because of the Count checks below.
-            Dim result() As String : result = Split(sr.ReadLine, ",")
+            Dim result() As String = Split(sr.ReadLine, ",")
             Dim p As New Employee
             p.actorFirstName = result(0)
             If result.Count > 1 Then
@@ -181,9 +181,8 @@ Public Class Form1
     End Sub
 
     Private Sub DeleteButton_Click(sender As Object, e As EventArgs) Handles DeleteButton.Click
-        Dim st As Integer = current
         'creating a duplicate entry so that the current one can be deleted
-        For i As Integer = st To count - 1 'goes to whatever entry is suppose to be deleted
+        For i As Integer = current To count - 1 'goes to whatever entry is suppose to be deleted
             ' Each entry takes the one after it, so the entries after the deleted one move down a
             ' slot and keep their order.
             staff(i) = staff(i + 1) 'that entry is replaced by the one after it, moving all other entries down
